@@ -1,0 +1,125 @@
+Public Class OthersForm
+    Private Sub OthersForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        GamePlanStuck.Font = FormMainMenu.PFBeauSansProSemiBoldL
+        Sunny.Font = FormMainMenu.PFBeauSansProSemiBoldS
+        Night.Font = FormMainMenu.PFBeauSansProSemiBoldS
+        Random.Font = FormMainMenu.PFBeauSansProSemiBoldS
+        MatchConditions.Font = FormMainMenu.PFBeauSansProSemiBoldL
+        DBGMODE.Font = FormMainMenu.PFBeauSansProSemiBoldS
+        EDITMODEPLAYERANIMATION.Font = FormMainMenu.PFBeauSansProSemiBoldL
+        '---------------------------------------------------------------------
+        Dim str As String = My.Computer.FileSystem.ReadAllText("sider.ini")
+        ' Only the exact text with single spaces around "=" is matched. If neither form is found,
+        ' the label keeps its previous text, which is "A" from the designer.
+        If str.Contains("debug = 1") Then
+            DGBStatues.Text = "ON ,"
+        ElseIf str.Contains("debug = 0") Then
+            DGBStatues.Text = "OFF ,"
+        End If
+        ' Masks out the ReadOnly bit, so other attributes such as Archive do not affect the
+        ' result.
+        If FileAttribute.ReadOnly = (GetAttr("sider.log") And FileAttribute.ReadOnly) Then
+            READO.Text = "TRUE"
+        Else
+            READO.Text = "FALSE"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Sets sider.log read-only before switching debug on in sider.ini.
+    ''' </summary>
+    Private Sub DebugButtonON_Click(sender As Object, e As EventArgs) Handles DebugButtonON.Click
+        If True Then
+            Dim oFile As System.IO.FileInfo
+            oFile = My.Computer.FileSystem.GetFileInfo(Application.StartupPath & "\sider.log")
+            oFile.IsReadOnly = True
+            oFile.Attributes = oFile.Attributes
+        End If
+        '---------------------------------------------------------------------
+        Dim contents As String = System.IO.File.ReadAllText("sider.ini")
+        ' Only the exact text "debug = 0" is rewritten. If the file spaces it differently, nothing
+        ' changes and the status label stays as it was.
+        contents = contents.Replace("debug = 0", "debug = 1")
+        System.IO.File.WriteAllText("sider.ini", contents)
+        '---------------------------------------------------------------------
+        Dim str As String = My.Computer.FileSystem.ReadAllText("sider.ini")
+        If str.Contains("debug = 1") Then
+            DGBStatues.Text = "ON ,"
+        ElseIf str.Contains("debug = 0") Then
+            DGBStatues.Text = "OFF ,"
+        End If
+    End Sub
+
+    Private Sub DebugButtonOFF_Click(sender As Object, e As EventArgs) Handles DebugButtonOFF.Click
+        Dim contents As String = System.IO.File.ReadAllText("sider.ini")
+        contents = contents.Replace("debug = 1", "debug = 0")
+        System.IO.File.WriteAllText("sider.ini", contents)
+        '---------------------------------------------------------------------
+        Dim str As String = My.Computer.FileSystem.ReadAllText("sider.ini")
+        If str.Contains("debug = 1") Then
+            DGBStatues.Text = "ON ,"
+        ElseIf str.Contains("debug = 0") Then
+            DGBStatues.Text = "OFF ,"
+        End If
+    End Sub
+
+    Private Sub Sunny_Click(sender As Object, e As EventArgs) Handles Sunny.Click
+        Dim contents As String = System.IO.File.ReadAllText(Application.StartupPath & "\modules\MatchConditions.lua")
+        ' Every "1" character anywhere in the file becomes "0", not only the weather values. Nil
+        ' is mapped next.
+        contents = contents.Replace("1", "0")
+        contents = contents.Replace("nil", "0")
+        System.IO.File.WriteAllText(Application.StartupPath & "\modules\MatchConditions.lua", contents)
+    End Sub
+
+    Private Sub Night_Click(sender As Object, e As EventArgs) Handles Night.Click
+        Dim contents As String = System.IO.File.ReadAllText(Application.StartupPath & "\modules\MatchConditions.lua")
+        ' Every "0" character anywhere in the file becomes "1". Nil is mapped next.
+        contents = contents.Replace("0", "1")
+        contents = contents.Replace("nil", "1")
+        System.IO.File.WriteAllText(Application.StartupPath & "\modules\MatchConditions.lua", contents)
+    End Sub
+
+    Private Sub Random_Click(sender As Object, e As EventArgs) Handles Random.Click
+        Dim contents As String = System.IO.File.ReadAllText(Application.StartupPath & "\modules\MatchConditions.lua")
+        ' After these two passes the file holds no "0" or "1" characters at all, so Sunny and
+        ' Night map nil back.
+        contents = contents.Replace("0", "nil")
+        contents = contents.Replace("1", "nil")
+        System.IO.File.WriteAllText(Application.StartupPath & "\modules\MatchConditions.lua", contents)
+    End Sub
+
+    ''' <summary>
+    ''' Overwrite is True, so files in the target with the same names are replaced. Target files not
+    ''' in the source are kept.
+    ''' </summary>
+    Private Sub EDITANMION_Click(sender As Object, e As EventArgs) Handles EDITANMION.Click
+        '-------------------------[ADD_EDIT_ANI]
+        My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\CALROLIA Professionals Patch Selector\MISC\EDITAnmi\ON", Application.StartupPath & "\CALROLIA Professionals Patch\common\demo\anime\FoxAnim\Interface", True)
+        MessageBox.Show("Successfully Enabled Edit Mode Player Animation" & Environment.NewLine &
+                        "Warning : Don't Close Sider.exe", "CALROLIA 2017 Professionals Patch Selector 2023",
+MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub EDITANMIOFF_Click(sender As Object, e As EventArgs) Handles EDITANMIOFF.Click
+        '-------------------------[ADD_EDIT_ANI]
+        My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\CALROLIA Professionals Patch Selector\MISC\EDITAnmi\OFF", Application.StartupPath & "\CALROLIA Professionals Patch\common\demo\anime\FoxAnim\Interface", True)
+        MessageBox.Show("Successfully Disabled Edit Mode Player Animation" & Environment.NewLine &
+                        "Warning : Don't Close Sider.exe", "CALROLIA 2017 Professionals Patch Selector 2023",
+MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub Guna2Button1_Click(sender As Object, e As EventArgs)
+        '-------------------------[ADD_WC32MOD]
+        My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\CALROLIA Professionals Patch Selector\MISC\WC32MOD\ON", Application.StartupPath & "\CALROLIA Professionals Patch\common\etc\pesdb\", True)
+        MessageBox.Show("Successfully Enabled World Cup 32 Nations Mod" & Environment.NewLine &
+                        "Warning : Don't Close Sider.exe", "CALROLIA 2017 Professionals Patch Selector 2023",
+MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub Guna2Button2_Click(sender As Object, e As EventArgs)
+        MessageBox.Show("Successfully Disabled World Cup 32 Nations Mod" & Environment.NewLine &
+                        "Warning : Don't Close Sider.exe", "CALROLIA 2017 Professionals Patch Selector 2023",
+MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+End Class

@@ -1,0 +1,36 @@
+Imports System.Drawing.Text
+Public Class PitchModule2
+
+
+
+    Private Sub PitchModule2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        PitchTITLE.Font = FormMainMenu.ConthraxSemiBold
+        ' This raises SelectedIndexChanged, so the first preview shows at startup.
+        PitchItems.SelectedIndex = 0
+
+        PitchItems.ItemsAppearance.Font = FormMainMenu.PFBeauSansProRegular
+        PitchItems.Font = FormMainMenu.PFBeauSansProRegular
+        ApplyPitch.Font = FormMainMenu.PFBeauSansProSemiBoldL
+    End Sub
+
+
+    Private Sub PitchItems_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PitchItems.SelectedIndexChanged
+
+        Dim SelectedPitch = PitchItems.SelectedItem.ToString()
+
+        ' Each item name must exist as a folder both here and under pitches\options.
+        PitchPreview.ImageLocation = Application.StartupPath + "\CALROLIA Professionals Patch Launcher\GFX\Pitch\" + SelectedPitch + "\Preview.jpg"
+
+    End Sub
+
+    Private Sub ApplyPitch_Click_1(sender As Object, e As EventArgs) Handles ApplyPitch.Click
+
+
+        Dim SelectedPitch = PitchItems.SelectedItem.ToString()
+        ' Same-named files in current are overwritten, but files from an earlier pitch stay.
+        My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\content\superLoader\RESOURCES\pitches\options\" + SelectedPitch + "\", Application.StartupPath + "\content\superLoader\RESOURCES\pitches\current", True)
+        MessageBox.Show("Successfully Changed Pitch", "CALROLIA Professionals Patch Launcher", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+
+End Class

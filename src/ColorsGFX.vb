@@ -21,7 +21,7 @@ Public Class ColorsGFX
         Dim selectedAcc As String = GFXItems.SelectedItem.ToString()
         ' Merges into current: same-named files are overwritten, extra files stay.
         My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\content\superLoader\RESOURCES\gfx\options\" & selectedAcc & "\", Application.StartupPath & "\content\superLoader\RESOURCES\gfx\current", True)
-        MessageBox.Show("Successfully Changed Pitch", "CALROLIA Professionals Patch Launcher", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show("Successfully Changed Graphics and Colors", "CALROLIA Professionals Patch Launcher", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 

@@ -22,6 +22,6 @@ Public Class GamePlayForm
         Dim SelectedGamePlay = GameplayItems.SelectedItem.ToString()
         ' Overwrite replaces same-named files only; other files stay.
         My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\CALROLIA Professionals Patch Launcher\Gameplay\" + SelectedGamePlay + "\", Application.StartupPath, True)
-        MessageBox.Show("Successfully Changed KONAMI CUP TO FIFA CLUB WORLD CUP", "CALROLIA Professionals Patch Launcher", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show("Successfully Changed Gameplay", "CALROLIA Professionals Patch Launcher", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 End Class

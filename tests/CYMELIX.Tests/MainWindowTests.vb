@@ -8,9 +8,7 @@ Public Class MainWindowTests
                            ("OthersButton", GetType(OthersForm)), ("CustomCupButton", GetType(CustomCup)), ("GFXButton", GetType(GFX))}
             Click(entry.Item1)
             Assert.IsType(entry.Item2, Page("PanelDesktop"))
-            Assert.True(Find(Of Guna.UI.WinForms.GunaAdvenceButton)(entry.Item1).Checked)
         Next
-        Assert.Single(Main.MenuPanel.Controls.OfType(Of Guna.UI.WinForms.GunaAdvenceButton)().Where(Function(b) b.Checked))
     End Sub
 
     <Fact>

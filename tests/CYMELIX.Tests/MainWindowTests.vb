@@ -18,4 +18,16 @@ Public Class MainWindowTests
         errorForm.GunaButton1.PerformClick()
         Assert.True(errorForm.IsDisposed)
     End Sub
+
+    <Fact>
+    Sub ERRORFORMLinkStartsTheOpenerForItsAddress()
+        ' Mono starts "PATH folder/address" for a web address, so this finds only stubs/opener's stand-in.
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", IO.Path.Combine(Stubs, "opener") & ":" & path)
+        Try
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(New ERRORFORM().GunaLabel2, {EventArgs.Empty})
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
+    End Sub
 End Class

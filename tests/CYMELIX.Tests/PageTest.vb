@@ -5,7 +5,7 @@
 Public MustInherit Class PageTest
     Implements IDisposable
 
-    Private Shared ReadOnly Stubs As String = FindStubs()
+    Protected Shared ReadOnly Stubs As String = FindStubs()
     Protected ReadOnly Main As New FormMainMenu
     ''' <summary>The texts of the message boxes the test's clicks opened; each is closed at once, as
     ''' MessageBox.Show waits for a person.</summary>

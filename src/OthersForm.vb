@@ -8,7 +8,7 @@ Public Class OthersForm
         DBGMODE.Font = FormMainMenu.PFBeauSansProSemiBoldS
         EDITMODEPLAYERANIMATION.Font = FormMainMenu.PFBeauSansProSemiBoldL
         '---------------------------------------------------------------------
-        Dim str As String = My.Computer.FileSystem.ReadAllText("sider.ini")
+        Dim str As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\sider.ini")
         ' Only the exact text with single spaces around "=" is matched. If neither form is found,
         ' the label keeps its previous text, which is "A" from the designer.
         If str.Contains("debug = 1") Then
@@ -18,7 +18,7 @@ Public Class OthersForm
         End If
         ' Masks out the ReadOnly bit, so other attributes such as Archive do not affect the
         ' result.
-        If FileAttribute.ReadOnly = (GetAttr("sider.log") And FileAttribute.ReadOnly) Then
+        If FileAttribute.ReadOnly = (GetAttr(Application.StartupPath & "\sider.log") And FileAttribute.ReadOnly) Then
             READO.Text = "TRUE"
         Else
             READO.Text = "FALSE"
@@ -36,13 +36,13 @@ Public Class OthersForm
             oFile.Attributes = oFile.Attributes
         End If
         '---------------------------------------------------------------------
-        Dim contents As String = System.IO.File.ReadAllText("sider.ini")
+        Dim contents As String = System.IO.File.ReadAllText(Application.StartupPath & "\sider.ini")
         ' Only the exact text "debug = 0" is rewritten. If the file spaces it differently, nothing
         ' changes and the status label stays as it was.
         contents = contents.Replace("debug = 0", "debug = 1")
-        System.IO.File.WriteAllText("sider.ini", contents)
+        System.IO.File.WriteAllText(Application.StartupPath & "\sider.ini", contents)
         '---------------------------------------------------------------------
-        Dim str As String = My.Computer.FileSystem.ReadAllText("sider.ini")
+        Dim str As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\sider.ini")
         If str.Contains("debug = 1") Then
             DGBStatues.Text = "ON ,"
         ElseIf str.Contains("debug = 0") Then
@@ -51,11 +51,11 @@ Public Class OthersForm
     End Sub
 
     Private Sub DebugButtonOFF_Click(sender As Object, e As EventArgs) Handles DebugButtonOFF.Click
-        Dim contents As String = System.IO.File.ReadAllText("sider.ini")
+        Dim contents As String = System.IO.File.ReadAllText(Application.StartupPath & "\sider.ini")
         contents = contents.Replace("debug = 1", "debug = 0")
-        System.IO.File.WriteAllText("sider.ini", contents)
+        System.IO.File.WriteAllText(Application.StartupPath & "\sider.ini", contents)
         '---------------------------------------------------------------------
-        Dim str As String = My.Computer.FileSystem.ReadAllText("sider.ini")
+        Dim str As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\sider.ini")
         If str.Contains("debug = 1") Then
             DGBStatues.Text = "ON ,"
         ElseIf str.Contains("debug = 0") Then
@@ -65,27 +65,25 @@ Public Class OthersForm
 
     Private Sub Sunny_Click(sender As Object, e As EventArgs) Handles Sunny.Click
         Dim contents As String = System.IO.File.ReadAllText(Application.StartupPath & "\modules\MatchConditions.lua")
-        ' Every "1" character anywhere in the file becomes "0", not only the weather values. Nil
-        ' is mapped next.
-        contents = contents.Replace("1", "0")
-        contents = contents.Replace("nil", "0")
+        ' Only values standing alone as 1 or nil become 0; digits inside numbers such as 10 stay.
+        contents = System.Text.RegularExpressions.Regex.Replace(contents, "(?<![\w.])1(?![\w.])", "0")
+        contents = System.Text.RegularExpressions.Regex.Replace(contents, "(?<![\w.])nil(?![\w.])", "0")
         System.IO.File.WriteAllText(Application.StartupPath & "\modules\MatchConditions.lua", contents)
     End Sub
 
     Private Sub Night_Click(sender As Object, e As EventArgs) Handles Night.Click
         Dim contents As String = System.IO.File.ReadAllText(Application.StartupPath & "\modules\MatchConditions.lua")
-        ' Every "0" character anywhere in the file becomes "1". Nil is mapped next.
-        contents = contents.Replace("0", "1")
-        contents = contents.Replace("nil", "1")
+        ' Only the values that stand alone as 0 or nil become 1.
+        contents = System.Text.RegularExpressions.Regex.Replace(contents, "(?<![\w.])0(?![\w.])", "1")
+        contents = System.Text.RegularExpressions.Regex.Replace(contents, "(?<![\w.])nil(?![\w.])", "1")
         System.IO.File.WriteAllText(Application.StartupPath & "\modules\MatchConditions.lua", contents)
     End Sub
 
     Private Sub Random_Click(sender As Object, e As EventArgs) Handles Random.Click
         Dim contents As String = System.IO.File.ReadAllText(Application.StartupPath & "\modules\MatchConditions.lua")
-        ' After these two passes the file holds no "0" or "1" characters at all, so Sunny and
-        ' Night map nil back.
-        contents = contents.Replace("0", "nil")
-        contents = contents.Replace("1", "nil")
+        ' After these two passes no value stands alone as 0 or 1, so Sunny and Night map nil back.
+        contents = System.Text.RegularExpressions.Regex.Replace(contents, "(?<![\w.])0(?![\w.])", "nil")
+        contents = System.Text.RegularExpressions.Regex.Replace(contents, "(?<![\w.])1(?![\w.])", "nil")
         System.IO.File.WriteAllText(Application.StartupPath & "\modules\MatchConditions.lua", contents)
     End Sub
 

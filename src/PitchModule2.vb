@@ -27,7 +27,9 @@ Public Class PitchModule2
 
 
         Dim SelectedPitch = PitchItems.SelectedItem.ToString()
-        ' Same-named files in current are overwritten, but files from an earlier pitch stay.
+        ' The earlier pitch's files are cleared first, once the chosen pitch's folder is found.
+        Dim Current = My.Computer.FileSystem.GetDirectoryInfo(Application.StartupPath + "\content\superLoader\RESOURCES\pitches\current")
+        If Current.Exists AndAlso My.Computer.FileSystem.DirectoryExists(Application.StartupPath + "\content\superLoader\RESOURCES\pitches\options\" + SelectedPitch) Then Current.Delete(True)
         My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\content\superLoader\RESOURCES\pitches\options\" + SelectedPitch + "\", Application.StartupPath + "\content\superLoader\RESOURCES\pitches\current", True)
         MessageBox.Show("Successfully Changed Pitch", "CALROLIA Professionals Patch Launcher", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub

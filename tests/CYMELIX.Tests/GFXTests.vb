@@ -11,10 +11,12 @@ Public Class GFXTests
 
     <Fact>
     Sub PitchSwitchCopiesTheChosenPitchIntoCurrent()
+        File.WriteAllText(GamePath("content/superLoader/RESOURCES/pitches/current/grass.dds"), "an earlier pitch's file")
         Click("Pitch")
         Switch("PitchItems", "PitchPreview", "CALROLIA Professionals Patch Launcher/GFX/Pitch/Famous Dogg bright/Preview.jpg", "ApplyPitch")
         Assert.Equal({"Successfully Changed Pitch"}, Shown)
         Assert.Contains("Famous Dogg bright", GameText("content/superLoader/RESOURCES/pitches/current/pitch.txt"))
+        Assert.False(File.Exists(GamePath("content/superLoader/RESOURCES/pitches/current/grass.dds")))
     End Sub
 
     <Fact>

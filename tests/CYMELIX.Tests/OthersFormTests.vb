@@ -22,10 +22,12 @@ Public Class OthersFormTests
 
     <Fact>
     Sub MatchConditionsRewriteEveryValue()
+        File.AppendAllText(GamePath("modules/MatchConditions.lua"), "m.minutes = 10" & vbLf)
         Click("OthersButton")
         For Each entry In {("Sunny", "0"), ("Night", "1"), ("Random", "nil"), ("Night", "1")}
             Click(entry.Item1)
             Assert.Contains($"{{ weather = {entry.Item2}, night = {entry.Item2}, season = {entry.Item2} }}", GameText("modules/MatchConditions.lua"))
+            Assert.Contains("m.minutes = 10", GameText("modules/MatchConditions.lua"))
         Next
         Assert.Empty(Shown)
     End Sub

@@ -33,7 +33,7 @@ Partial Class OthersForm
         Me.Sunny = New Guna.UI2.WinForms.Guna2Button()
         Me.Night = New Guna.UI2.WinForms.Guna2Button()
         Me.Random = New Guna.UI2.WinForms.Guna2Button()
-        Me.DGBStatues = New Guna.UI.WinForms.GunaLabel()
+        Me.DebugStatus = New Guna.UI.WinForms.GunaLabel()
         Me.READO = New Guna.UI.WinForms.GunaLabel()
         Me.DBGMODE = New Guna.UI.WinForms.GunaLabel()
         Me.EDITMODEPLAYERANIMATION = New Guna.UI.WinForms.GunaLabel()
@@ -186,18 +186,18 @@ Partial Class OthersForm
         Me.Random.Text = " RANDOM"
         Me.Random.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'DGBStatues
+        'DebugStatus
         '
-        Me.DGBStatues.AutoSize = True
-        Me.DGBStatues.BackColor = System.Drawing.Color.Transparent
-        Me.Guna2Transition1.SetDecoration(Me.DGBStatues, Guna.UI2.AnimatorNS.DecorationType.None)
-        Me.DGBStatues.Font = New System.Drawing.Font("Segoe UI", 9.0!)
-        Me.DGBStatues.ForeColor = System.Drawing.SystemColors.Control
-        Me.DGBStatues.Location = New System.Drawing.Point(111, 11)
-        Me.DGBStatues.Name = "DGBStatues"
-        Me.DGBStatues.Size = New System.Drawing.Size(15, 15)
-        Me.DGBStatues.TabIndex = 8
-        Me.DGBStatues.Text = "A"
+        Me.DebugStatus.AutoSize = True
+        Me.DebugStatus.BackColor = System.Drawing.Color.Transparent
+        Me.Guna2Transition1.SetDecoration(Me.DebugStatus, Guna.UI2.AnimatorNS.DecorationType.None)
+        Me.DebugStatus.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.DebugStatus.ForeColor = System.Drawing.SystemColors.Control
+        Me.DebugStatus.Location = New System.Drawing.Point(111, 11)
+        Me.DebugStatus.Name = "DebugStatus"
+        Me.DebugStatus.Size = New System.Drawing.Size(15, 15)
+        Me.DebugStatus.TabIndex = 8
+        Me.DebugStatus.Text = "A"
         '
         'READO
         '
@@ -288,7 +288,7 @@ Partial Class OthersForm
         Me.Controls.Add(Me.EDITMODEPLAYERANIMATION)
         Me.Controls.Add(Me.DBGMODE)
         Me.Controls.Add(Me.READO)
-        Me.Controls.Add(Me.DGBStatues)
+        Me.Controls.Add(Me.DebugStatus)
         Me.Controls.Add(Me.Random)
         Me.Controls.Add(Me.Night)
         Me.Controls.Add(Me.Sunny)
@@ -314,7 +314,7 @@ Partial Class OthersForm
     Friend WithEvents Sunny As Guna.UI2.WinForms.Guna2Button
     Friend WithEvents Night As Guna.UI2.WinForms.Guna2Button
     Friend WithEvents Random As Guna.UI2.WinForms.Guna2Button
-    Friend WithEvents DGBStatues As Guna.UI.WinForms.GunaLabel
+    Friend WithEvents DebugStatus As Guna.UI.WinForms.GunaLabel
     Friend WithEvents READO As Guna.UI.WinForms.GunaLabel
     Friend WithEvents DBGMODE As Guna.UI.WinForms.GunaLabel
     Friend WithEvents EDITMODEPLAYERANIMATION As Guna.UI.WinForms.GunaLabel

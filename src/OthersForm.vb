@@ -12,9 +12,9 @@ Public Class OthersForm
         ' Only the exact text with single spaces around "=" is matched. If neither form is found,
         ' the label keeps its previous text, which is "A" from the designer.
         If str.Contains("debug = 1") Then
-            DGBStatues.Text = "ON ,"
+            DebugStatus.Text = "ON ,"
         ElseIf str.Contains("debug = 0") Then
-            DGBStatues.Text = "OFF ,"
+            DebugStatus.Text = "OFF ,"
         End If
         ' Masks out the ReadOnly bit, so other attributes such as Archive do not affect the
         ' result.
@@ -29,12 +29,9 @@ Public Class OthersForm
     ''' Sets sider.log read-only before switching debug on in sider.ini.
     ''' </summary>
     Private Sub DebugButtonON_Click(sender As Object, e As EventArgs) Handles DebugButtonON.Click
-        If True Then
-            Dim oFile As System.IO.FileInfo
-            oFile = My.Computer.FileSystem.GetFileInfo(Application.StartupPath & "\sider.log")
-            oFile.IsReadOnly = True
-            oFile.Attributes = oFile.Attributes
-        End If
+        Dim oFile As System.IO.FileInfo
+        oFile = My.Computer.FileSystem.GetFileInfo(Application.StartupPath & "\sider.log")
+        oFile.IsReadOnly = True
         '---------------------------------------------------------------------
         Dim contents As String = System.IO.File.ReadAllText(Application.StartupPath & "\sider.ini")
         ' Only the exact text "debug = 0" is rewritten. If the file spaces it differently, nothing
@@ -44,9 +41,9 @@ Public Class OthersForm
         '---------------------------------------------------------------------
         Dim str As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\sider.ini")
         If str.Contains("debug = 1") Then
-            DGBStatues.Text = "ON ,"
+            DebugStatus.Text = "ON ,"
         ElseIf str.Contains("debug = 0") Then
-            DGBStatues.Text = "OFF ,"
+            DebugStatus.Text = "OFF ,"
         End If
     End Sub
 
@@ -57,9 +54,9 @@ Public Class OthersForm
         '---------------------------------------------------------------------
         Dim str As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\sider.ini")
         If str.Contains("debug = 1") Then
-            DGBStatues.Text = "ON ,"
+            DebugStatus.Text = "ON ,"
         ElseIf str.Contains("debug = 0") Then
-            DGBStatues.Text = "OFF ,"
+            DebugStatus.Text = "OFF ,"
         End If
     End Sub
 
@@ -92,7 +89,6 @@ Public Class OthersForm
     ''' in the source are kept.
     ''' </summary>
     Private Sub EDITANMION_Click(sender As Object, e As EventArgs) Handles EDITANMION.Click
-        '-------------------------[ADD_EDIT_ANI]
         My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\CALROLIA Professionals Patch Selector\MISC\EDITAnmi\ON", Application.StartupPath & "\CALROLIA Professionals Patch\common\demo\anime\FoxAnim\Interface", True)
         MessageBox.Show("Successfully Enabled Edit Mode Player Animation" & Environment.NewLine &
                         "Warning : Don't Close Sider.exe", "CALROLIA 2017 Professionals Patch Selector 2023",
@@ -100,22 +96,20 @@ MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub EDITANMIOFF_Click(sender As Object, e As EventArgs) Handles EDITANMIOFF.Click
-        '-------------------------[ADD_EDIT_ANI]
         My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\CALROLIA Professionals Patch Selector\MISC\EDITAnmi\OFF", Application.StartupPath & "\CALROLIA Professionals Patch\common\demo\anime\FoxAnim\Interface", True)
         MessageBox.Show("Successfully Disabled Edit Mode Player Animation" & Environment.NewLine &
                         "Warning : Don't Close Sider.exe", "CALROLIA 2017 Professionals Patch Selector 2023",
 MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
-    Private Sub Guna2Button1_Click(sender As Object, e As EventArgs)
-        '-------------------------[ADD_WC32MOD]
+    Private Sub WC32MODON_Click(sender As Object, e As EventArgs)
         My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\CALROLIA Professionals Patch Selector\MISC\WC32MOD\ON", Application.StartupPath & "\CALROLIA Professionals Patch\common\etc\pesdb\", True)
         MessageBox.Show("Successfully Enabled World Cup 32 Nations Mod" & Environment.NewLine &
                         "Warning : Don't Close Sider.exe", "CALROLIA 2017 Professionals Patch Selector 2023",
 MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
-    Private Sub Guna2Button2_Click(sender As Object, e As EventArgs)
+    Private Sub WC32MODOFF_Click(sender As Object, e As EventArgs)
         MessageBox.Show("Successfully Disabled World Cup 32 Nations Mod" & Environment.NewLine &
                         "Warning : Don't Close Sider.exe", "CALROLIA 2017 Professionals Patch Selector 2023",
 MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -2,7 +2,7 @@ Public Class OthersFormTests
     Inherits PageTest
 
     Private Sub AssertDebugLabels(debug As String, readOnlyLog As String)
-        Assert.Equal(debug, Find(Of Label)("DGBStatues").Text)
+        Assert.Equal(debug, Find(Of Label)("DebugStatus").Text)
         Assert.Equal(readOnlyLog, Find(Of Label)("READO").Text)
     End Sub
 
@@ -17,7 +17,7 @@ Public Class OthersFormTests
         AssertDebugLabels("ON ,", "TRUE")
         Click("DebugButtonOFF")
         Assert.Contains("debug = 0", GameText("sider.ini"))
-        Assert.Equal("OFF ,", Find(Of Label)("DGBStatues").Text)
+        Assert.Equal("OFF ,", Find(Of Label)("DebugStatus").Text)
     End Sub
 
     <Fact>

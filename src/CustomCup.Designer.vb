@@ -23,7 +23,7 @@ Partial Class CustomCup
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.ApplyFWCW = New Guna.UI2.WinForms.Guna2Button()
-        Me.Guna2Button1 = New Guna.UI2.WinForms.Guna2Button()
+        Me.ApplyDefault = New Guna.UI2.WinForms.Guna2Button()
         Me.SuspendLayout()
         '
         'ApplyFWCW
@@ -40,19 +40,19 @@ Partial Class CustomCup
         Me.ApplyFWCW.TabIndex = 17
         Me.ApplyFWCW.Text = "Select"
         '
-        'Guna2Button1
+        'ApplyDefault
         '
-        Me.Guna2Button1.CheckedState.Parent = Me.Guna2Button1
-        Me.Guna2Button1.CustomImages.Parent = Me.Guna2Button1
-        Me.Guna2Button1.Font = New System.Drawing.Font("Segoe UI", 9.0!)
-        Me.Guna2Button1.ForeColor = System.Drawing.Color.White
-        Me.Guna2Button1.HoverState.Parent = Me.Guna2Button1
-        Me.Guna2Button1.Location = New System.Drawing.Point(823, 388)
-        Me.Guna2Button1.Name = "Guna2Button1"
-        Me.Guna2Button1.ShadowDecoration.Parent = Me.Guna2Button1
-        Me.Guna2Button1.Size = New System.Drawing.Size(151, 32)
-        Me.Guna2Button1.TabIndex = 18
-        Me.Guna2Button1.Text = "Default"
+        Me.ApplyDefault.CheckedState.Parent = Me.ApplyDefault
+        Me.ApplyDefault.CustomImages.Parent = Me.ApplyDefault
+        Me.ApplyDefault.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.ApplyDefault.ForeColor = System.Drawing.Color.White
+        Me.ApplyDefault.HoverState.Parent = Me.ApplyDefault
+        Me.ApplyDefault.Location = New System.Drawing.Point(823, 388)
+        Me.ApplyDefault.Name = "ApplyDefault"
+        Me.ApplyDefault.ShadowDecoration.Parent = Me.ApplyDefault
+        Me.ApplyDefault.Size = New System.Drawing.Size(151, 32)
+        Me.ApplyDefault.TabIndex = 18
+        Me.ApplyDefault.Text = "Default"
         '
         'CustomCup
         '
@@ -60,7 +60,7 @@ Partial Class CustomCup
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackgroundImage = Global.CYMELIX.My.Resources.Resources.CUPMOD
         Me.ClientSize = New System.Drawing.Size(996, 443)
-        Me.Controls.Add(Me.Guna2Button1)
+        Me.Controls.Add(Me.ApplyDefault)
         Me.Controls.Add(Me.ApplyFWCW)
         Me.Name = "CustomCup"
         Me.Text = "CustomCup"
@@ -69,5 +69,5 @@ Partial Class CustomCup
     End Sub
 
     Friend WithEvents ApplyFWCW As Guna.UI2.WinForms.Guna2Button
-    Friend WithEvents Guna2Button1 As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents ApplyDefault As Guna.UI2.WinForms.Guna2Button
 End Class

@@ -6,7 +6,7 @@ Public Class CustomCup
         MessageBox.Show("Successfully Changed KONAMI CUP TO FIFA CLUB WORLD CUP", "CALROLIA Professionals Patch Selector", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
-    Private Sub Guna2Button1_Click(sender As Object, e As EventArgs) Handles Guna2Button1.Click
+    Private Sub ApplyDefault_Click(sender As Object, e As EventArgs) Handles ApplyDefault.Click
         ' Restores only files present in Default.
         My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\CALROLIA Professionals Patch Selector\MISC\CustomCup\Default", Application.StartupPath, True)
     End Sub

@@ -23,8 +23,8 @@ Partial Class ERRORFORM
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.GunaLabel1 = New Guna.UI.WinForms.GunaLabel()
-        Me.GunaLabel2 = New Guna.UI.WinForms.GunaLabel()
-        Me.GunaButton1 = New Guna.UI.WinForms.GunaButton()
+        Me.WebsiteLink = New Guna.UI.WinForms.GunaLabel()
+        Me.CloseButton = New Guna.UI.WinForms.GunaButton()
         Me.GunaPictureBox2 = New Guna.UI.WinForms.GunaPictureBox()
         Me.GunaPictureBox1 = New Guna.UI.WinForms.GunaPictureBox()
         CType(Me.GunaPictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -40,41 +40,41 @@ Partial Class ERRORFORM
         Me.GunaLabel1.Size = New System.Drawing.Size(0, 15)
         Me.GunaLabel1.TabIndex = 1
         '
-        'GunaLabel2
+        'WebsiteLink
         '
-        Me.GunaLabel2.AutoSize = True
-        Me.GunaLabel2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GunaLabel2.Font = New System.Drawing.Font("Segoe UI", 9.0!)
-        Me.GunaLabel2.Location = New System.Drawing.Point(8, 266)
-        Me.GunaLabel2.Name = "GunaLabel2"
-        Me.GunaLabel2.Size = New System.Drawing.Size(121, 15)
-        Me.GunaLabel2.TabIndex = 14
-        Me.GunaLabel2.Text = "launcher-home.example"
+        Me.WebsiteLink.AutoSize = True
+        Me.WebsiteLink.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.WebsiteLink.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.WebsiteLink.Location = New System.Drawing.Point(8, 266)
+        Me.WebsiteLink.Name = "WebsiteLink"
+        Me.WebsiteLink.Size = New System.Drawing.Size(121, 15)
+        Me.WebsiteLink.TabIndex = 14
+        Me.WebsiteLink.Text = "launcher-home.example"
         '
-        'GunaButton1
+        'CloseButton
         '
-        Me.GunaButton1.Animated = True
-        Me.GunaButton1.AnimationHoverSpeed = 0.07!
-        Me.GunaButton1.AnimationSpeed = 0.03!
-        Me.GunaButton1.BaseColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(74, Byte), Integer), CType(CType(130, Byte), Integer))
-        Me.GunaButton1.BorderColor = System.Drawing.Color.Black
-        Me.GunaButton1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GunaButton1.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.GunaButton1.FocusedColor = System.Drawing.Color.Empty
-        Me.GunaButton1.Font = New System.Drawing.Font("Segoe UI", 9.0!)
-        Me.GunaButton1.ForeColor = System.Drawing.Color.White
-        Me.GunaButton1.Image = Global.CYMELIX.My.Resources.Resources.Close
-        Me.GunaButton1.ImageAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GunaButton1.ImageSize = New System.Drawing.Size(45, 30)
-        Me.GunaButton1.Location = New System.Drawing.Point(497, 10)
-        Me.GunaButton1.Name = "GunaButton1"
-        Me.GunaButton1.OnHoverBaseColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(74, Byte), Integer), CType(CType(130, Byte), Integer))
-        Me.GunaButton1.OnHoverBorderColor = System.Drawing.Color.Black
-        Me.GunaButton1.OnHoverForeColor = System.Drawing.Color.White
-        Me.GunaButton1.OnHoverImage = Nothing
-        Me.GunaButton1.OnPressedColor = System.Drawing.Color.Black
-        Me.GunaButton1.Size = New System.Drawing.Size(60, 40)
-        Me.GunaButton1.TabIndex = 13
+        Me.CloseButton.Animated = True
+        Me.CloseButton.AnimationHoverSpeed = 0.07!
+        Me.CloseButton.AnimationSpeed = 0.03!
+        Me.CloseButton.BaseColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(74, Byte), Integer), CType(CType(130, Byte), Integer))
+        Me.CloseButton.BorderColor = System.Drawing.Color.Black
+        Me.CloseButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CloseButton.DialogResult = System.Windows.Forms.DialogResult.None
+        Me.CloseButton.FocusedColor = System.Drawing.Color.Empty
+        Me.CloseButton.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.CloseButton.ForeColor = System.Drawing.Color.White
+        Me.CloseButton.Image = Global.CYMELIX.My.Resources.Resources.Close
+        Me.CloseButton.ImageAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.CloseButton.ImageSize = New System.Drawing.Size(45, 30)
+        Me.CloseButton.Location = New System.Drawing.Point(497, 10)
+        Me.CloseButton.Name = "CloseButton"
+        Me.CloseButton.OnHoverBaseColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(74, Byte), Integer), CType(CType(130, Byte), Integer))
+        Me.CloseButton.OnHoverBorderColor = System.Drawing.Color.Black
+        Me.CloseButton.OnHoverForeColor = System.Drawing.Color.White
+        Me.CloseButton.OnHoverImage = Nothing
+        Me.CloseButton.OnPressedColor = System.Drawing.Color.Black
+        Me.CloseButton.Size = New System.Drawing.Size(60, 40)
+        Me.CloseButton.TabIndex = 13
         '
         'GunaPictureBox2
         '
@@ -106,8 +106,8 @@ Partial Class ERRORFORM
         Me.ClientSize = New System.Drawing.Size(569, 287)
         Me.ControlBox = False
         Me.Controls.Add(Me.GunaPictureBox1)
-        Me.Controls.Add(Me.GunaLabel2)
-        Me.Controls.Add(Me.GunaButton1)
+        Me.Controls.Add(Me.WebsiteLink)
+        Me.Controls.Add(Me.CloseButton)
         Me.Controls.Add(Me.GunaPictureBox2)
         Me.Controls.Add(Me.GunaLabel1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
@@ -124,6 +124,6 @@ Partial Class ERRORFORM
     Friend WithEvents GunaPictureBox1 As Guna.UI.WinForms.GunaPictureBox
     Friend WithEvents GunaLabel1 As Guna.UI.WinForms.GunaLabel
     Friend WithEvents GunaPictureBox2 As Guna.UI.WinForms.GunaPictureBox
-    Friend WithEvents GunaButton1 As Guna.UI.WinForms.GunaButton
-    Friend WithEvents GunaLabel2 As Guna.UI.WinForms.GunaLabel
+    Friend WithEvents CloseButton As Guna.UI.WinForms.GunaButton
+    Friend WithEvents WebsiteLink As Guna.UI.WinForms.GunaLabel
 End Class

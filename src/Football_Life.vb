@@ -28,7 +28,7 @@ Public Class Football_Life
         OpenChildForm(New MasterLeagueCoachForm)
     End Sub
 
-    Private Sub STARTSCREEN_Click(sender As Object, e As EventArgs) Handles PressRoom.Click
+    Private Sub PressRoom_Click(sender As Object, e As EventArgs) Handles PressRoom.Click
         OpenChildForm(New PressRoom)
     End Sub
 End Class

@@ -15,7 +15,7 @@ Public Class MainWindowTests
     Sub ERRORFORMButtonClosesIt()
         Dim errorForm As New ERRORFORM
         errorForm.Show()
-        errorForm.GunaButton1.PerformClick()
+        errorForm.CloseButton.PerformClick()
         Assert.True(errorForm.IsDisposed)
     End Sub
 
@@ -25,7 +25,7 @@ Public Class MainWindowTests
         Dim path = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", IO.Path.Combine(Stubs, "opener") & ":" & path)
         Try
-            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(New ERRORFORM().GunaLabel2, {EventArgs.Empty})
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(New ERRORFORM().WebsiteLink, {EventArgs.Empty})
         Finally
             Environment.SetEnvironmentVariable("PATH", path)
         End Try

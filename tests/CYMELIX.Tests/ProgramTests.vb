@@ -51,7 +51,7 @@ Public Class ProgramTests
                        Dim errorForm = Application.OpenForms.OfType(Of ERRORFORM)().FirstOrDefault(Function(f) f.Visible)
                        If errorForm IsNot Nothing Then
                            errorShown = errorForm.Modal
-                           errorForm.GunaButton1.PerformClick()
+                           errorForm.CloseButton.PerformClick()
                        ElseIf Not applied Then
                            applied = True
                            ' The stand-in game has no folder for the third pitch.

@@ -48,7 +48,7 @@ Public Class SwitcherTests
         Click("CustomCupButton", "ApplyFWCW")
         Assert.Equal({"Successfully Changed KONAMI CUP TO FIFA CLUB WORLD CUP"}, Shown)
         Assert.Contains("FWCW", GameText("cup.txt"))
-        Click("Guna2Button1")
+        Click("ApplyDefault")
         Assert.Contains("Default", GameText("cup.txt"))
         Assert.Single(Shown)
     End Sub

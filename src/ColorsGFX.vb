@@ -12,15 +12,15 @@ Public Class ColorsGFX
     End Sub
 
     Private Sub GFXItems_SelectedIndexChanged(sender As Object, e As EventArgs) Handles GFXItems.SelectedIndexChanged
-        Dim selectedAcc As String = GFXItems.SelectedItem.ToString()
+        Dim selectedGFX As String = GFXItems.SelectedItem.ToString()
         ' Item text doubles as folder name, here and under options.
-        GFXPreview.ImageLocation = Application.StartupPath & "\CALROLIA Professionals Patch Launcher\GFX\GFX\" & selectedAcc & "\Preview.jpg"
+        GFXPreview.ImageLocation = Application.StartupPath & "\CALROLIA Professionals Patch Launcher\GFX\GFX\" & selectedGFX & "\Preview.jpg"
     End Sub
 
     Private Sub ApplyGFX_Click(sender As Object, e As EventArgs) Handles ApplyGFX.Click
-        Dim selectedAcc As String = GFXItems.SelectedItem.ToString()
+        Dim selectedGFX As String = GFXItems.SelectedItem.ToString()
         ' Merges into current: same-named files are overwritten, extra files stay.
-        My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\content\superLoader\RESOURCES\gfx\options\" & selectedAcc & "\", Application.StartupPath & "\content\superLoader\RESOURCES\gfx\current", True)
+        My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\content\superLoader\RESOURCES\gfx\options\" & selectedGFX & "\", Application.StartupPath & "\content\superLoader\RESOURCES\gfx\current", True)
         MessageBox.Show("Successfully Changed Graphics and Colors", "CALROLIA Professionals Patch Launcher", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub

@@ -1,4 +1,3 @@
-Imports System.Drawing.Text
 Public Class GamePlayForm
     Private Sub GamePlayForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' This raises SelectedIndexChanged, so the preview loads at startup and Apply always has

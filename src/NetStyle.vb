@@ -29,11 +29,11 @@ Public Class NetStyle
 
         ' The item text is used verbatim as the folder name, so renaming an item means renaming
         ' its folder to match exactly.
-        NetPhysicsPreview.ImageLocation = Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetPhysics\" + (gn) + "\Preview.jpg"
+        NetPhysicsPreview.ImageLocation = Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetPhysics\" + gn + "\Preview.jpg"
     End Sub
     Private Sub NetWeaveItems_SelectedIndexChanged(sender As Object, e As EventArgs) Handles NetWeaveItems.SelectedIndexChanged
         Dim gn = NetWeaveItems.SelectedItem.ToString()
-        NetWeavePreview.ImageLocation = Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetWeave\" + (gn) + "\Preview.jpg"
+        NetWeavePreview.ImageLocation = Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetWeave\" + gn + "\Preview.jpg"
 
     End Sub
 
@@ -42,8 +42,8 @@ Public Class NetStyle
 
         ' Overwrite is True, so the patch's current file is replaced. If the second copy throws,
         ' the first is already replaced and no success message appears.
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetPhysics\" + (Gn) + "\goalnet_L.xml", Application.StartupPath + "\LantaTo Patch\common\bg\model\bg\goal\goalnet_L.xml", True)
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetPhysics\" + (Gn) + "\goalnet_R.xml", Application.StartupPath + "\LantaTo Patch\common\bg\model\bg\goal\goalnet_R.xml", True)
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetPhysics\" + Gn + "\goalnet_L.xml", Application.StartupPath + "\LantaTo Patch\common\bg\model\bg\goal\goalnet_L.xml", True)
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetPhysics\" + Gn + "\goalnet_R.xml", Application.StartupPath + "\LantaTo Patch\common\bg\model\bg\goal\goalnet_R.xml", True)
         MessageBox.Show("Successfully Changed Net Physics", "LantaTo Patch Launcher", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
@@ -54,9 +54,9 @@ Public Class NetStyle
 
         ' The textures are copied one by one, so a failure partway leaves the earlier ones
         ' replaced.
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetWeave\" + (Gn) + "\x_net00.dds", Application.StartupPath + "\LantaTo Patch\common\bg\model\bg\goal\texture\x_net00.dds", True)
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetWeave\" + (Gn) + "\x_net01.dds", Application.StartupPath + "\LantaTo Patch\common\bg\model\bg\goal\texture\x_net01.dds", True)
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetWeave\" + (Gn) + "\x_net02.dds", Application.StartupPath + "\LantaTo Patch\common\bg\model\bg\goal\texture\x_net02.dds", True)
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetWeave\" + Gn + "\x_net00.dds", Application.StartupPath + "\LantaTo Patch\common\bg\model\bg\goal\texture\x_net00.dds", True)
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetWeave\" + Gn + "\x_net01.dds", Application.StartupPath + "\LantaTo Patch\common\bg\model\bg\goal\texture\x_net01.dds", True)
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Patch Launcher\GFX\GoalNetWeave\" + Gn + "\x_net02.dds", Application.StartupPath + "\LantaTo Patch\common\bg\model\bg\goal\texture\x_net02.dds", True)
         MessageBox.Show("Successfully Changed Net Weaves Style", "LantaTo Patch Launcher", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
 

@@ -1,4 +1,3 @@
-Imports System.Drawing.Text
 Public Class PitchModule2
 
 
@@ -23,7 +22,7 @@ Public Class PitchModule2
 
     End Sub
 
-    Private Sub ApplyPitch_Click_1(sender As Object, e As EventArgs) Handles ApplyPitch.Click
+    Private Sub ApplyPitch_Click(sender As Object, e As EventArgs) Handles ApplyPitch.Click
 
 
         Dim SelectedPitch = PitchItems.SelectedItem.ToString()
